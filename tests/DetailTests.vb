@@ -88,6 +88,7 @@ Public Class DetailTests
         Assert.Equal("山縣有朋", list.Text)
         detail.Button1.PerformClick()
         Assert.True(detail.IsDisposed)
+        Assert.True(list.Visible)
         Assert.Equal("歴代総理大臣リスト", list.Text)
     End Sub
 
