@@ -7,7 +7,7 @@ Public Class Form1
     ''' parses it. Reordering or inserting entries shifts every index after that point, so the wrong
     ''' detail window would open.
     ''' </summary>
-    Dim month() As String = {"　初  代　伊藤博文", "　２代目　黒田清隆", "　３代目　山縣有朋", "　４代目　松方正義", _
+    Dim terms() As String = {"　初  代　伊藤博文", "　２代目　黒田清隆", "　３代目　山縣有朋", "　４代目　松方正義", _
                              "　５代目　伊藤博文", "　６代目　松方正義", "　７代目　伊藤博文", "　８代目　大隈重信", _
                              "　９代目　山縣有朋", "１０代目　伊藤博文", "１１代目　桂太郎", "１２代目　西園寺公望", _
                              "１３代目　桂太郎", "１４代目　西園寺公望", "１５代目　桂太郎", "１６代目　山本權兵衞", _
@@ -43,8 +43,8 @@ Public Class Form1
         Dim i As Integer
         ' Adds the items in array order. This keeps ListBox1.SelectedIndex equal to the array
         ' index, which the selection handler depends on.
-        For i = 0 To month.Length - 1
-            ListBox1.Items.Add(month(i))   '総理大臣データを追加
+        For i = 0 To terms.Length - 1
+            ListBox1.Items.Add(terms(i))   '総理大臣データを追加
         Next i
     End Sub
 
@@ -430,7 +430,7 @@ Public Class Form1
             Case 90
                 'タイトル名
                 souri57()
-            ' Term 91 matches the last array entry (month.Length is 91). If an entry is added to
+            ' Term 91 matches the last array entry (terms.Length is 91). If an entry is added to
             ' the array without a Case here, selecting it silently does nothing.
             Case 91
                 'タイトル名
