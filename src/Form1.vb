@@ -2,7 +2,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Display strings for the list, in order of term. Entry i is term i+1, so the array order must
-    ''' match the Case numbers in ListBox1_SelectedIndexChanged_1. For example, index 4 is the fifth
+    ''' match the Case numbers in ListBox1_SelectedIndexChanged. For example, index 4 is the fifth
     ''' term, and Case 5 handles it. Each string carries its own full-width term number, and nothing
     ''' parses it. Reordering or inserting entries shifts every index after that point, so the wrong
     ''' detail window would open.
@@ -53,7 +53,7 @@ Public Class Form1
     ''' actually changes, so picking the entry that is already selected opens nothing. Every real
     ''' change opens another window, because the souri methods always create a new one.
     ''' </summary>
-    Private Sub ListBox1_SelectedIndexChanged_1(ByVal sender As System.Object, _
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, _
                                                 ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
 
 
