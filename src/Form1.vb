@@ -58,10 +58,8 @@ Public Class Form1
 
 
         ' Converts the zero-based index to the one-based term number. With no selection the index
-        ' is -1, so the value is 0 and no Case matches. CByte throws OverflowException once the
-        ' value passes 255, so the list must stay at 255 entries or fewer for this conversion to
-        ' hold.
-        Select Case CByte(ListBox1.SelectedIndex + 1)
+        ' is -1, so the value is 0 and no Case matches.
+        Select Case ListBox1.SelectedIndex + 1
 
             ' Each Case value is a term number, and the method it calls is numbered per person in
             ' order of first term. A person who served several times is reached from several
