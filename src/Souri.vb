@@ -37,9 +37,8 @@ Public Class Souri
             Dim listForm As New Form1
             listForm.Owner = Me
             listForm.Show()
-            ' This form's Owner must be a Form1 for the cast and title change to work. A null
-            ' Owner or an owner of another type throws here.
-            CType(Owner, Form1).Text = "歴代総理大臣リスト"
+            ' This form's Owner is the list, which gets its title back. A null Owner throws here.
+            Owner.Text = "歴代総理大臣リスト"
             Close()
 
         End If
