@@ -474,7 +474,7 @@ Public Class Form1
         ' The resource name must match the manifest name exactly, including case. For VB projects
         ' this is the root namespace followed by the file name. A name that does not match makes
         ' GetManifestResourceStream return Nothing, and no portrait can be built from that.
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.ito_hirofumi.jpg"))
 
@@ -529,7 +529,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.kuroda_kiyotaka.jpg"))
 
@@ -571,7 +571,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.yamagata_aritomo.jpg"))
 
@@ -614,7 +614,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.matsukata_masayoshi.jpg"))
 
@@ -658,7 +658,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.ookuma_shigenobu.jpg"))
 
@@ -701,7 +701,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.katsura_taro.jpg"))
 
@@ -743,7 +743,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.saionji_kinmochi.jpg"))
 
@@ -785,7 +785,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.yamamoto_gonbei.jpg"))
 
@@ -827,7 +827,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.terauchi_masatake.jpg"))
 
@@ -869,7 +869,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.hara_takashi.jpg"))
 
@@ -912,7 +912,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.takahashi_korekiyo.jpg"))
 
@@ -954,7 +954,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.katou_tomosaburou.jpg"))
 
@@ -996,7 +996,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.kiyoura_keigo.jpg"))
 
@@ -1038,7 +1038,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.katou_takaaki.jpg"))
 
@@ -1080,7 +1080,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.wakatsuki_reijiro.jpg"))
 
@@ -1122,7 +1122,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.tanaka_giichi.jpg"))
 
@@ -1164,7 +1164,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.hamaguchi_osachi.jpg"))
 
@@ -1206,7 +1206,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.inukai_tsuyoshi.jpg"))
 
@@ -1248,7 +1248,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.saitou_makoto.jpg"))
 
@@ -1290,7 +1290,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.okada_keisuke.jpg"))
 
@@ -1332,7 +1332,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.hirota_kouki.jpg"))
 
@@ -1374,7 +1374,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.hayashi_senjyuuro.jpg"))
 
@@ -1416,7 +1416,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.konoe_fumimaro.jpg"))
 
@@ -1458,7 +1458,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.hiranuma_kiichiro.jpg"))
 
@@ -1500,7 +1500,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.abe_nobuyuki.jpg"))
 
@@ -1542,7 +1542,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.yonai_mitsumasa.jpg"))
 
@@ -1585,7 +1585,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.toujyou_hideki.jpg"))
 
@@ -1627,7 +1627,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.koiso_kuniaki.jpg"))
 
@@ -1669,7 +1669,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.suzuki_kantaro.jpg"))
 
@@ -1712,7 +1712,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.higashikuninomiya_naruhiko.jpg"))
 
@@ -1755,7 +1755,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.shidehara_kijyuuro.jpg"))
 
@@ -1798,7 +1798,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.yoshida_shigeru.jpg"))
 
@@ -1840,7 +1840,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.katayama_tetu.jpg"))
 
@@ -1882,7 +1882,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.ashida_hitoshi.jpg"))
 
@@ -1924,7 +1924,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.hatoyama_ichiro.jpg"))
 
@@ -1966,7 +1966,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.ishibashi_tanzan.jpg"))
 
@@ -2008,7 +2008,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.kishi_nobusuke.jpg"))
 
@@ -2050,7 +2050,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.ikeda_hayato.jpg"))
 
@@ -2092,7 +2092,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.satou_eisaku.jpg"))
 
@@ -2134,7 +2134,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.tanaka_kakuei.jpg"))
 
@@ -2176,7 +2176,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.miki_takeo.jpg"))
 
@@ -2218,7 +2218,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.fukuda_takeo.jpg"))
 
@@ -2260,7 +2260,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.oohira_masayoshi.jpg"))
 
@@ -2302,7 +2302,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.suzuki_zenkou.jpg"))
 
@@ -2344,7 +2344,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.nakasone_yasuhiro.jpg"))
 
@@ -2386,7 +2386,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.takeshita_noboru.jpg"))
 
@@ -2428,7 +2428,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.uno_sousuke.jpg"))
 
@@ -2470,7 +2470,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.kaifu_toshiki.jpg"))
 
@@ -2512,7 +2512,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.miyazawa_kiichi.jpg"))
 
@@ -2554,7 +2554,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.hosokawa_morihiro.jpg"))
 
@@ -2596,7 +2596,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.hata_tsutomu.jpg"))
 
@@ -2638,7 +2638,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.murayama_tomoichi.jpg"))
 
@@ -2680,7 +2680,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.hashimoto_ryuutaro.jpg"))
 
@@ -2722,7 +2722,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.obuchi_keizou.jpg"))
 
@@ -2764,7 +2764,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.mori_yoshirou.jpg"))
 
@@ -2807,7 +2807,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.koizumi_jyunichirou.jpg"))
 
@@ -2849,7 +2849,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.abe_sinzou.jpg"))
 
@@ -2892,7 +2892,7 @@ Public Class Form1
         '写真
         Dim assembly As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
-        Dim bmp As Object = New System.Drawing.Bitmap( _
+        Dim bmp As New System.Drawing.Bitmap( _
             assembly.GetManifestResourceStream( _
                 "Souri.fukuda_yasuo.jpg"))
 
