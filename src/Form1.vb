@@ -483,8 +483,6 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        ' A two-element array of which only index 1 is used. It holds the whole biography text.
-        Dim data(1) As String
         ' The biography resources are read as Shift_JIS. A text file saved in any other encoding,
         ' such as UTF-8, will show garbled Japanese. The device must also provide the Shift_JIS
         ' code page, or GetEncoding fails before anything is read.
@@ -494,8 +492,7 @@ Public Class Form1
 
         ' Reads the entire biography in one call. There is no paging or length limit, so the
         ' TextBox receives however much text the resource holds.
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         ' Closing the reader also closes the text resource stream. The portrait stream opened
         ' above is separate and stays open.
@@ -536,13 +533,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.kuroda_kiyotaka.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -579,13 +574,11 @@ Public Class Form1
 
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.yamagata_aritomo.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -622,13 +615,11 @@ Public Class Form1
 
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.matsukata_masayoshi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -666,13 +657,11 @@ Public Class Form1
 
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.ookuma_shigenobu.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -708,13 +697,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.katsura_taro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -750,13 +737,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.saionji_kinmochi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -792,13 +777,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.yamamoto_gonbei.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -834,13 +817,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.terauchi_masatake.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -876,13 +857,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.hara_takashi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -919,13 +898,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.takahashi_korekiyo.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -961,13 +938,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.katou_tomosaburou.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1003,13 +978,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.kiyoura_keigo.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1045,13 +1018,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.katou_takaaki.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1087,13 +1058,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.wakatsuki_reijiro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1129,13 +1098,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.tanaka_giichi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1171,13 +1138,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.hamaguchi_osachi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1213,13 +1178,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.inukai_tsuyoshi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1255,13 +1218,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.saitou_makoto.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1297,13 +1258,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.okada_keisuke.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1339,13 +1298,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.hirota_kouki.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1381,13 +1338,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.hayashi_senjyuuro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1423,13 +1378,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.konoe_fumimaro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1465,13 +1418,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.hiranuma_kiichiro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1507,13 +1458,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.abe_nobuyuki.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1549,13 +1498,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.yonai_mitsumasa.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1592,13 +1539,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.toujyou_hideki.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1634,13 +1579,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.koiso_kuniaki.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1676,13 +1619,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.suzuki_kantaro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1719,13 +1660,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.higashikuninomiya_naruhiko.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1762,13 +1701,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.shidehara_kijyuuro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1805,13 +1742,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.yoshida_shigeru.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1847,13 +1782,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.katayama_tetu.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1889,13 +1822,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.ashida_hitoshi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1931,13 +1862,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.hatoyama_ichiro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -1973,13 +1902,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.ishibashi_tanzan.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2015,13 +1942,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.kishi_nobusuke.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2057,13 +1982,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.ikeda_hayato.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2099,13 +2022,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.satou_eisaku.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2141,13 +2062,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.tanaka_kakuei.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2183,13 +2102,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.miki_takeo.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2225,13 +2142,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.fukuda_takeo.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2267,13 +2182,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.oohira_masayoshi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2309,13 +2222,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.suzuki_zenkou.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2351,13 +2262,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.nakasone_yasuhiro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2393,13 +2302,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.takeshita_noboru.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2435,13 +2342,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.uno_sousuke.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2477,13 +2382,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.kaifu_toshiki.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2519,13 +2422,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.miyazawa_kiichi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2561,13 +2462,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.hosokawa_morihiro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2603,13 +2502,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.hata_tsutomu.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2645,13 +2542,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.murayama_tomoichi.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2687,13 +2582,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.hashimoto_ryuutaro.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2729,13 +2622,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.obuchi_keizou.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2771,13 +2662,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.mori_yoshirou.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2814,13 +2703,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.koizumi_jyunichirou.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2856,13 +2743,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.abe_sinzou.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
@@ -2899,13 +2784,11 @@ Public Class Form1
         souriForm.PictureBox1.Image = bmp
 
         Dim sr As System.IO.StreamReader
-        Dim data(1) As String
         sr = New System.IO.StreamReader( _
               assembly.GetManifestResourceStream("Souri.fukuda_yasuo.txt"), _
                   System.Text.Encoding.GetEncoding("shift-jis"))
 
-        data(1) = sr.ReadToEnd()
-        souriForm.TextBox1.Text = data(1)
+        souriForm.TextBox1.Text = sr.ReadToEnd()
 
         sr.Close()
     End Sub
