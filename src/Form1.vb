@@ -32,9 +32,9 @@ Public Class Form1
                              "８９代目　小泉純一郎", "９０代目　安倍晋三", "９１代目　福田康夫"}
 
     ''' <summary>
-    ''' Fills the list once at startup. The window title set here is replaced by a person's name as
-    ''' soon as any entry is picked, and it is never restored; Label1 keeps showing the list
-    ''' heading.
+    ''' Fills the list once at startup. Picking an entry replaces the window title set here with a
+    ''' person's name, and リストへ戻る in the detail window sets it back; Label1 keeps showing the
+    ''' list heading.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'タイトル名
