@@ -54,7 +54,7 @@ Public Class Form1
     ''' change opens another window, because the souri methods always create a new one.
     ''' </summary>
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, _
-                                                ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+                                              ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
 
 
         ' Converts the zero-based index to the one-based term number. With no selection the index
